@@ -318,7 +318,7 @@ NEXT_n:
 
     Private Sub subEditPaste()
 
-        If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
+        If Clipboard.GetDataObject IsNot Nothing AndAlso Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
             If txtInSql.Focused Then
                 txtInSql.Paste()
             End If
@@ -335,13 +335,11 @@ NEXT_n:
 
     Private Sub subEditSelctAll()
 
-        If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
-            If txtInSql.Focused Then
-                txtInSql.SelectAll()
-            End If
-            If txtOutSql.Focused Then
-                txtOutSql.SelectAll()
-            End If
+        If txtInSql.Focused Then
+            txtInSql.SelectAll()
+        End If
+        If txtOutSql.Focused Then
+            txtOutSql.SelectAll()
         End If
 
     End Sub
@@ -351,19 +349,17 @@ NEXT_n:
     End Sub
     Private Sub subEditUndo()
 
-        If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
-            If txtInSql.Focused Then
-                txtInSql.Undo()
-            End If
-            If txtOutSql.Focused Then
-                ' Only one level is kept. An indent or line-break edit restores the text saved
-                ' before it; any other edit falls back to the TextBox's own undo.
-                If wUndo <> "" Then
-                    txtOutSql.Text = wUndo
-                    wUndo = ""
-                Else
-                    txtOutSql.Undo()
-                End If
+        If txtInSql.Focused Then
+            txtInSql.Undo()
+        End If
+        If txtOutSql.Focused Then
+            ' Only one level is kept. An indent or line-break edit restores the text saved
+            ' before it; any other edit falls back to the TextBox's own undo.
+            If wUndo <> "" Then
+                txtOutSql.Text = wUndo
+                wUndo = ""
+            Else
+                txtOutSql.Undo()
             End If
         End If
 
