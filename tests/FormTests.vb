@@ -148,8 +148,11 @@ Public Class FormTests
     <Fact>
     Public Sub StatusHintShowsOnEnterAndClearsOnLeave()
         Dim raise = Sub(name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.cmdClose, {EventArgs.Empty})
+        Dim top = form.pnlBottom.Top
         raise("OnMouseEnter")
         Assert.Equal("SqlSk 終了", form.stsLabel.Text)
+        ' The status bar keeps its height, so the button does not move away from the pointer.
+        Assert.Equal(top, form.pnlBottom.Top)
         raise("OnMouseLeave")
         Assert.Equal("", form.stsLabel.Text)
     End Sub
