@@ -318,7 +318,8 @@ NEXT_n:
 
     Private Sub subEditPaste()
 
-        If Clipboard.GetDataObject IsNot Nothing AndAlso Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
+        Dim wData = Clipboard.GetDataObject
+        If wData IsNot Nothing AndAlso wData.GetDataPresent(DataFormats.Text) Then
             If txtInSql.Focused Then
                 txtInSql.Paste()
             End If
