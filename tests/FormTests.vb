@@ -81,9 +81,7 @@ Public Class FormTests
 
     <Fact>
     Public Sub ResetLineBreaksJoinsTheCommaLines()
-        Format("select a,b from t")
-        form.txtOutSql.Focus()
-        form.txtOutSql.SelectAll()
+        SelectOutput(Format("select a,b from t"))
         form.cmdResetCRLF.PerformClick()
         Assert.Equal("select a,b " & vbCrLf & "  from t", form.txtOutSql.Text)
     End Sub
@@ -137,11 +135,10 @@ Public Class FormTests
 
     <Fact>
     Public Sub FontSizeSetsBothPanesAndChecksOneItem()
-        For Each size In {12, 8, 10}
-            Dim item = If(size = 12, form.mnuOptionFontBig, If(size = 8, form.mnuOptionFontSmall, form.mnuOptionFontNormal))
-            item.PerformClick()
-            Assert.Equal({size, size}, {form.txtInSql.Font.Size, form.txtOutSql.Font.Size})
-            Assert.Equal({item}, {form.mnuOptionFontNormal, form.mnuOptionFontBig, form.mnuOptionFontSmall}.Where(Function(i) i.Checked))
+        For Each pick In {(form.mnuOptionFontBig, 12.0!), (form.mnuOptionFontSmall, 8.0!), (form.mnuOptionFontNormal, 10.0!)}
+            pick.Item1.PerformClick()
+            Assert.Equal({pick.Item2, pick.Item2}, {form.txtInSql.Font.Size, form.txtOutSql.Font.Size})
+            Assert.Equal({pick.Item1}, {form.mnuOptionFontNormal, form.mnuOptionFontBig, form.mnuOptionFontSmall}.Where(Function(i) i.Checked))
         Next
     End Sub
 
