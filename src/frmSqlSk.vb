@@ -71,12 +71,15 @@ Public Class frmSqlSk
 
     Private Sub subGo()
 
+        ' BackgroundWorker allows no overlapping runs, so a press while a format is still running
+        ' is let go, before wInSql can change under the running one.
+        If BackgroundWorker1.IsBusy Then Exit Sub
+
         txtOutSql.Text = ""
         wInSql = txtInSql.Text
 
         ' DoWork runs on a worker thread and must not touch controls, so the input text is copied
-        ' into wInSql here first. BackgroundWorker allows no overlapping runs: calling this again
-        ' while a format is still running throws InvalidOperationException.
+        ' into wInSql here first.
         BackgroundWorker1.RunWorkerAsync()
 
 
@@ -148,7 +151,7 @@ Public Class frmSqlSk
 
                 ' The two-character operators must be tested before the one-character ones.
                 ' Otherwise "<=" would come out as "< = ".
-                If Mid(wInSql, n - 1, 1) <> " " Then wOutSql = wOutSql & Space(1)
+                If n > 1 AndAlso Mid(wInSql, n - 1, 1) <> " " Then wOutSql = wOutSql & Space(1)
                 wOutSql = wOutSql & Mid(wInSql, n, 2) & Space(1)
                 ' Skips the operator's second character, since the loop adds the other 1.
                 n = n + 2 - 1
@@ -163,7 +166,7 @@ Public Class frmSqlSk
                Mid(wInSql, n, 1) = "<" Or _
                Mid(wInSql, n, 1) = ">" Then
 
-                If Mid(wInSql, n - 1, 1) <> " " Then wOutSql = wOutSql & Space(1)
+                If n > 1 AndAlso Mid(wInSql, n - 1, 1) <> " " Then wOutSql = wOutSql & Space(1)
                 wOutSql = wOutSql & Mid(wInSql, n, 1) & Space(1)
                 b = 1
                 GoTo NEXT_n
@@ -187,11 +190,14 @@ Public Class frmSqlSk
             '-- キーワード前後設定
             l = 0
             ' The keyword list is scanned until the "[end]" sentinel, so KW must always end with
-            ' it. A match needs the keyword followed by a space and ignores case.
+            ' it. A match needs the keyword followed by a space and ignores case. A word keyword
+            ' must also start a word, so "color " holds no "OR ".
             Do While KW(l) <> "[end]"
 
                 m = Len(KW(l))
-                If UCase(Mid(wInSql, n, m + 1)) = KW(l) & " " Then
+                If UCase(Mid(wInSql, n, m + 1)) = KW(l) & " " And _
+                   Not (n > 1 AndAlso Char.IsLetter(KW(l), 0) AndAlso _
+                        (Char.IsLetterOrDigit(wInSql, n - 2) Or Mid(wInSql, n - 1, 1) = "_")) Then
                     ' No line break is written before the first keyword, so the output never
                     ' starts with an empty line.
                     If wOutSql <> "" Then
@@ -229,7 +235,11 @@ NEXT_n:
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         ' RunWorkerCompleted is raised on the UI thread, so the result can be written to the
-        ' control here.
+        ' control here. A run that failed shows its error instead of a partial result.
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Exit Sub
+        End If
         txtOutSql.Text = wOutSql
 
     End Sub

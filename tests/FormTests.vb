@@ -40,14 +40,18 @@ Public Class FormTests
 
     <Fact>
     Public Sub FormatLaysOutTheExample()
-        Dim lines = Format("select a,b from t where x=1 and y<=2 order by a").Split({vbCrLf}, StringSplitOptions.None)
+        ' The second press, in Format, comes while the first format still runs.
+        form.txtInSql.Text = "select a,b from t where x=1 and y<=2 order by a"
+        form.mnuFileGo.PerformClick()
+        Dim lines = Format(form.txtInSql.Text).Split({vbCrLf}, StringSplitOptions.None)
         Assert.Equal({"select a,", "       b", "  from t", " where x = 1", "   and y <= 2", " order by a"}, lines.Select(Function(l) l.TrimEnd()).ToArray())
     End Sub
 
     <Fact>
-    Public Sub FormatIndentsInsideBracketsAndDropsLineBreaks()
+    Public Sub FormatIndentsInsideBracketsDropsLineBreaksAndKeepsWordsWhole()
         Assert.Equal("INSERT INTO t " & vbCrLf & "VALUES (1," & vbCrLf & Space(14) & "2)", Format("INSERT INTO t VALUES(1,2)"))
         Assert.Equal("select a" & vbCrLf & "  from t " & vbCrLf & " where a != b", Format("select" & vbTab & "a" & vbCrLf & "from   t where a!=b"))
+        Assert.Equal("select color " & vbCrLf & "  from t", Format("select color from t"))
     End Sub
 
     <Fact>
