@@ -195,7 +195,7 @@ Public Class frmSqlSk
             Do While KW(l) <> "[end]"
 
                 m = Len(KW(l))
-                If UCase(Mid(wInSql, n, m + 1)) = KW(l) & " " And _
+                If UCase(Mid(wInSql, n, m + 1)) = KW(l) & " " AndAlso _
                    Not (n > 1 AndAlso Char.IsLetter(KW(l), 0) AndAlso _
                         (Char.IsLetterOrDigit(wInSql, n - 2) Or Mid(wInSql, n - 1, 1) = "_")) Then
                     ' No line break is written before the first keyword, so the output never
