@@ -25,7 +25,7 @@ Partial Class frmSqlSk
         Me.mnuFileGo = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuFileClear = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator
-        Me.muuFileExit = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuFileExit = New System.Windows.Forms.ToolStripMenuItem
         Me.編集EToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuEditUndo = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
@@ -79,7 +79,7 @@ Partial Class frmSqlSk
         '
         'ファイルFToolStripMenuItem
         '
-        Me.ファイルFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileGo, Me.mnuFileClear, Me.ToolStripMenuItem3, Me.muuFileExit})
+        Me.ファイルFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFileGo, Me.mnuFileClear, Me.ToolStripMenuItem3, Me.mnuFileExit})
         Me.ファイルFToolStripMenuItem.Name = "ファイルFToolStripMenuItem"
         Me.ファイルFToolStripMenuItem.Size = New System.Drawing.Size(66, 20)
         Me.ファイルFToolStripMenuItem.Text = "ファイル(&F)"
@@ -103,11 +103,11 @@ Partial Class frmSqlSk
         Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
         Me.ToolStripMenuItem3.Size = New System.Drawing.Size(155, 6)
         '
-        'muuFileExit
+        'mnuFileExit
         '
-        Me.muuFileExit.Name = "muuFileExit"
-        Me.muuFileExit.Size = New System.Drawing.Size(158, 22)
-        Me.muuFileExit.Text = "終了(&X)"
+        Me.mnuFileExit.Name = "mnuFileExit"
+        Me.mnuFileExit.Size = New System.Drawing.Size(158, 22)
+        Me.mnuFileExit.Text = "終了(&X)"
         '
         '編集EToolStripMenuItem
         '
@@ -420,7 +420,7 @@ Partial Class frmSqlSk
     Friend WithEvents txtInSql As System.Windows.Forms.TextBox
     Friend WithEvents txtOutSql As System.Windows.Forms.TextBox
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents muuFileExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFileExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ヘルプToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelpAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents オプションOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

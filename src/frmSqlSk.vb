@@ -244,7 +244,7 @@ NEXT_n:
 
     End Sub
 
-    Private Sub mnuOptionFontNromal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptionFontNormal.Click
+    Private Sub mnuOptionFontNormal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOptionFontNormal.Click
         subOptionFontNormal()
     End Sub
 
@@ -341,10 +341,10 @@ NEXT_n:
     End Sub
 
     Private Sub mnuEditSelectedAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEditSelectedAll.Click
-        subEditSelctAll()
+        subEditSelectAll()
     End Sub
 
-    Private Sub subEditSelctAll()
+    Private Sub subEditSelectAll()
 
         If txtInSql.Focused Then
             txtInSql.SelectAll()
@@ -394,7 +394,7 @@ NEXT_n:
 
     End Sub
 
-    Private Sub muuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles muuFileExit.Click
+    Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click
         subClose()
 
     End Sub
@@ -512,7 +512,7 @@ NEXT_n:
 
     End Sub
 
-    Private Sub cmdReSetCRLF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetCRLF.Click
+    Private Sub cmdResetCRLF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetCRLF.Click
         subReSetCRLF()
     End Sub
 
