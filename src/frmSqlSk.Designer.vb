@@ -20,7 +20,7 @@ Partial Class frmSqlSk
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSqlSk))
-        Me.mnuEdit = New System.Windows.Forms.MenuStrip
+        Me.mnuMain = New System.Windows.Forms.MenuStrip
         Me.ファイルFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuFileGo = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuFileClear = New System.Windows.Forms.ToolStripMenuItem
@@ -60,7 +60,7 @@ Partial Class frmSqlSk
         Me.txtInSql = New System.Windows.Forms.TextBox
         Me.txtOutSql = New System.Windows.Forms.TextBox
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker
-        Me.mnuEdit.SuspendLayout()
+        Me.mnuMain.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
         Me.pnlBottom.SuspendLayout()
         Me.pnlMain.Panel1.SuspendLayout()
@@ -68,14 +68,14 @@ Partial Class frmSqlSk
         Me.pnlMain.SuspendLayout()
         Me.SuspendLayout()
         '
-        'mnuEdit
+        'mnuMain
         '
-        Me.mnuEdit.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ファイルFToolStripMenuItem, Me.編集EToolStripMenuItem, Me.オプションOToolStripMenuItem, Me.ヘルプToolStripMenuItem})
-        Me.mnuEdit.Location = New System.Drawing.Point(0, 0)
-        Me.mnuEdit.Name = "mnuEdit"
-        Me.mnuEdit.Size = New System.Drawing.Size(632, 24)
-        Me.mnuEdit.TabIndex = 0
-        Me.mnuEdit.Text = "MenuStrip1"
+        Me.mnuMain.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ファイルFToolStripMenuItem, Me.編集EToolStripMenuItem, Me.オプションOToolStripMenuItem, Me.ヘルプToolStripMenuItem})
+        Me.mnuMain.Location = New System.Drawing.Point(0, 0)
+        Me.mnuMain.Name = "mnuMain"
+        Me.mnuMain.Size = New System.Drawing.Size(632, 24)
+        Me.mnuMain.TabIndex = 0
+        Me.mnuMain.Text = "MenuStrip1"
         '
         'ファイルFToolStripMenuItem
         '
@@ -392,12 +392,12 @@ Partial Class frmSqlSk
         Me.Controls.Add(Me.pnlMain)
         Me.Controls.Add(Me.pnlBottom)
         Me.Controls.Add(Me.StatusStrip1)
-        Me.Controls.Add(Me.mnuEdit)
+        Me.Controls.Add(Me.mnuMain)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "frmSqlSk"
         Me.Text = "SqlSk"
-        Me.mnuEdit.ResumeLayout(False)
-        Me.mnuEdit.PerformLayout()
+        Me.mnuMain.ResumeLayout(False)
+        Me.mnuMain.PerformLayout()
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()
         Me.pnlBottom.ResumeLayout(False)
@@ -410,7 +410,7 @@ Partial Class frmSqlSk
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents mnuEdit As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
     Friend WithEvents ファイルFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents pnlBottom As System.Windows.Forms.Panel

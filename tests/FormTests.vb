@@ -34,7 +34,7 @@ Public Class FormTests
     Public Sub StartOpensTheWindow()
         Assert.Equal(640, form.Width)
         Assert.Equal(480, form.Height)
-        Assert.Equal({"ファイル(&F)", "編集(&E)", "オプション(&O)", "ヘルプ(&C)"}, form.mnuEdit.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
+        Assert.Equal({"ファイル(&F)", "編集(&E)", "オプション(&O)", "ヘルプ(&C)"}, form.mnuMain.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
         Assert.Equal("", form.stsLabel.Text)
     End Sub
 
