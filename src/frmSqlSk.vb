@@ -545,7 +545,7 @@ NEXT_n:
         wUndo = ""
     End Sub
 
-    Private Sub txtInSql_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInSql.MouseHover
+    Private Sub txtInSql_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInSql.MouseHover
         stsLabel.Text = "整形前SQL入力領域"
     End Sub
 
@@ -553,7 +553,7 @@ NEXT_n:
         stsLabel.Text = ""
     End Sub
 
-    Private Sub txtOutSql_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOutSql.MouseHover
+    Private Sub txtOutSql_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtOutSql.MouseHover
         stsLabel.Text = "整形後SQL出力領域"
     End Sub
 
@@ -577,7 +577,7 @@ NEXT_n:
         stsLabel.Text = ""
     End Sub
 
-    Private Sub btnIndentToLeft_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnIndentToLeft.MouseHover
+    Private Sub btnIndentToLeft_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnIndentToLeft.MouseHover
         stsLabel.Text = "選択範囲を左へインデント"
     End Sub
 
@@ -585,7 +585,7 @@ NEXT_n:
         stsLabel.Text = ""
     End Sub
 
-    Private Sub btnIndentToRight_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnIndentToRight.MouseHover
+    Private Sub btnIndentToRight_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnIndentToRight.MouseHover
         stsLabel.Text = "選択範囲を右へインデント"
     End Sub
 
@@ -601,7 +601,7 @@ NEXT_n:
         stsLabel.Text = ""
     End Sub
 
-    Private Sub btnSetCRLF_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSetCRLF.MouseHover
+    Private Sub btnSetCRLF_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSetCRLF.MouseHover
         stsLabel.Text = "選択範囲のカンマ("","")後へ改行をセット"
     End Sub
 
