@@ -421,7 +421,7 @@ NEXT_n:
     Private Sub subIndentToLeft()
 
         Dim wBuf As String
-        Dim pSelStart, pSelLen As Integer
+        Dim pSelStart As Integer
         Dim wStr As String
 
         If txtOutSql.SelectedText <> "" Then
@@ -429,7 +429,6 @@ NEXT_n:
             wBuf = txtOutSql.Text
 
             pSelStart = txtOutSql.SelectionStart
-            pSelLen = txtOutSql.SelectionLength
 
             ' Removes INDENT spaces after each line break in the selection, and at its start if it
             ' begins with them. Lines with fewer than INDENT leading spaces are left as they are.
@@ -459,16 +458,15 @@ NEXT_n:
     End Sub
 
     Private Sub subIndentToRight()
-        Dim pWork As String
-        Dim pSelStart, pSelLen As Integer
+        Dim wBuf As String
+        Dim pSelStart As Integer
         Dim wStr As String
 
         If txtOutSql.SelectedText <> "" Then
 
-            pWork = txtOutSql.Text
+            wBuf = txtOutSql.Text
 
             pSelStart = txtOutSql.SelectionStart
-            pSelLen = txtOutSql.SelectionLength
 
             ' Adds INDENT spaces at the start of the selection and after each line break inside
             ' it.
@@ -477,7 +475,7 @@ NEXT_n:
             txtOutSql.Focus()
             txtOutSql.Select(pSelStart, Len(wStr))
             ' This is set after the text change for the same reason: TextChanged clears wUndo.
-            wUndo = pWork
+            wUndo = wBuf
 
         End If
 
